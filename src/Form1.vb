@@ -92,7 +92,7 @@ Public Class Form1
             CInt(nameY.Text) - 1 < 0 Or CInt(nameY.Text) - 1 > nameList.GetUpperBound(0) Then
             TextBox1.Text = "OUT OF BOUNDS!"
         Else
-            If nameX.Text <> nameY.Text Then
+            If CInt(nameX.Text) <> CInt(nameY.Text) Then
                 moveName(CInt(nameX.Text) - 1, CInt(nameY.Text) - 1)
             End If
             displayList()
