@@ -88,8 +88,9 @@ Public Class Form1
         ByVal e As System.EventArgs) Handles moveButton.Click
 
         ' The boxes hold 1-based positions, so one is subtracted to get the array index.
-        If CInt(nameX.Text) - 1 < 0 Or CInt(nameX.Text) - 1 > nameList.GetUpperBound(0) Or _
-            CInt(nameY.Text) - 1 < 0 Or CInt(nameY.Text) - 1 > nameList.GetUpperBound(0) Then
+        If Not IsNumeric(nameX.Text) OrElse Not IsNumeric(nameY.Text) OrElse _
+            CInt(nameX.Text) - 1 < 0 OrElse CInt(nameX.Text) - 1 > nameList.GetUpperBound(0) OrElse _
+            CInt(nameY.Text) - 1 < 0 OrElse CInt(nameY.Text) - 1 > nameList.GetUpperBound(0) Then
             TextBox1.Text = "OUT OF BOUNDS!"
         Else
             If CInt(nameX.Text) <> CInt(nameY.Text) Then
@@ -108,7 +109,8 @@ Public Class Form1
 
     Private Sub delButton_Click(ByVal sender As System.Object, _
         ByVal e As System.EventArgs) Handles delButton.Click
-        If CInt(delBox.Text) - 1 < 0 Or CInt(delBox.Text) - 1 > nameList.GetUpperBound(0) Then
+        If Not IsNumeric(delBox.Text) OrElse _
+            CInt(delBox.Text) - 1 < 0 OrElse CInt(delBox.Text) - 1 > nameList.GetUpperBound(0) Then
             TextBox1.Text = "OUT OF BOUNDS!"
         Else
             delName(CInt(delBox.Text) - 1)

@@ -90,7 +90,9 @@ Public Class Form1Tests
     <InlineData("6", "2")>
     <InlineData("2", "0")>
     <InlineData("2", "6")>
-    Public Sub MoveOutsideTheListIsRefused(x As String, y As String)
+    <InlineData("", "2")>
+    <InlineData("2", "x")>
+    Public Sub MoveOutsideTheListOrNotANumberIsRefused(x As String, y As String)
         Move(x, y)
         Assert.Equal(Listed(A, B, C, D, E), form.displayBox.Text)
         Assert.Equal("OUT OF BOUNDS!", form.TextBox1.Text)
@@ -100,7 +102,8 @@ Public Class Form1Tests
     <Theory>
     <InlineData("0")>
     <InlineData("6")>
-    Public Sub DeleteOutsideTheListIsRefused(position As String)
+    <InlineData("x")>
+    Public Sub DeleteOutsideTheListOrNotANumberIsRefused(position As String)
         Delete(position)
         Assert.Equal(Listed(A, B, C, D, E), form.displayBox.Text)
         Assert.Equal("OUT OF BOUNDS!", form.TextBox1.Text)
