@@ -77,8 +77,7 @@ Public Class Form1
     Private Sub addButton_Click(ByVal sender As System.Object, _
         ByVal e As System.EventArgs) Handles addButton.Click
 
-        Dim nn As String = nameBox.Text
-        addName(nn)
+        addName(nameBox.Text)
         nameBox.Text = ""
         displayList()
 
