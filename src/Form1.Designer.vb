@@ -34,7 +34,7 @@ Partial Class Form1
         Me.delButton = New System.Windows.Forms.Button()
         Me.delBox = New System.Windows.Forms.TextBox()
         Me.Label3 = New System.Windows.Forms.Label()
-        Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.statusBox = New System.Windows.Forms.TextBox()
         Me.SuspendLayout()
         '
         'displayBox
@@ -137,14 +137,14 @@ Partial Class Form1
         Me.Label3.TabIndex = 11
         Me.Label3.Text = "#"
         '
-        'TextBox1
+        'statusBox
         '
-        Me.TextBox1.Location = New System.Drawing.Point(13, 131)
-        Me.TextBox1.Multiline = True
-        Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.Size = New System.Drawing.Size(211, 107)
-        Me.TextBox1.TabIndex = 12
-        Me.TextBox1.Text = "It was good meeting you. Thanks again for the interview.  I look forward to your " & _
+        Me.statusBox.Location = New System.Drawing.Point(13, 131)
+        Me.statusBox.Multiline = True
+        Me.statusBox.Name = "statusBox"
+        Me.statusBox.Size = New System.Drawing.Size(211, 107)
+        Me.statusBox.TabIndex = 12
+        Me.statusBox.Text = "It was good meeting you. Thanks again for the interview.  I look forward to your " & _
             "response to my application, and hope to soon be a part of your team. - Jordan Fie" & _
             "lding"
         '
@@ -153,7 +153,7 @@ Partial Class Form1
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(410, 261)
-        Me.Controls.Add(Me.TextBox1)
+        Me.Controls.Add(Me.statusBox)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.delBox)
         Me.Controls.Add(Me.delButton)
@@ -184,6 +184,6 @@ Partial Class Form1
     Friend WithEvents delButton As System.Windows.Forms.Button
     Friend WithEvents delBox As System.Windows.Forms.TextBox
     Friend WithEvents Label3 As System.Windows.Forms.Label
-    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents statusBox As System.Windows.Forms.TextBox
 
 End Class

@@ -90,7 +90,7 @@ Public Class Form1
         If Not IsNumeric(nameX.Text) OrElse Not IsNumeric(nameY.Text) OrElse _
             CInt(nameX.Text) - 1 < 0 OrElse CInt(nameX.Text) - 1 > nameList.GetUpperBound(0) OrElse _
             CInt(nameY.Text) - 1 < 0 OrElse CInt(nameY.Text) - 1 > nameList.GetUpperBound(0) Then
-            TextBox1.Text = "OUT OF BOUNDS!"
+            statusBox.Text = "OUT OF BOUNDS!"
         Else
             If CInt(nameX.Text) <> CInt(nameY.Text) Then
                 moveName(CInt(nameX.Text) - 1, CInt(nameY.Text) - 1)
@@ -110,7 +110,7 @@ Public Class Form1
         ByVal e As System.EventArgs) Handles delButton.Click
         If Not IsNumeric(delBox.Text) OrElse _
             CInt(delBox.Text) - 1 < 0 OrElse CInt(delBox.Text) - 1 > nameList.GetUpperBound(0) Then
-            TextBox1.Text = "OUT OF BOUNDS!"
+            statusBox.Text = "OUT OF BOUNDS!"
         Else
             delName(CInt(delBox.Text) - 1)
             displayList()

@@ -95,7 +95,7 @@ Public Class Form1Tests
     Public Sub MoveOutsideTheListOrNotANumberIsRefused(x As String, y As String)
         Move(x, y)
         Assert.Equal(Listed(A, B, C, D, E), form.displayBox.Text)
-        Assert.Equal("OUT OF BOUNDS!", form.TextBox1.Text)
+        Assert.Equal("OUT OF BOUNDS!", form.statusBox.Text)
         Assert.Equal("", form.nameX.Text & form.nameY.Text)
     End Sub
 
@@ -106,7 +106,7 @@ Public Class Form1Tests
     Public Sub DeleteOutsideTheListOrNotANumberIsRefused(position As String)
         Delete(position)
         Assert.Equal(Listed(A, B, C, D, E), form.displayBox.Text)
-        Assert.Equal("OUT OF BOUNDS!", form.TextBox1.Text)
+        Assert.Equal("OUT OF BOUNDS!", form.statusBox.Text)
         Assert.Equal("", form.delBox.Text)
     End Sub
 End Class
